@@ -61,12 +61,13 @@ Public Class ImageButtonTests
     <InlineData(30, 21)>
     <InlineData(31, 20)>
     Public Sub TileImagesCutsTheImageIntoItsRegions(ByVal width As Integer, ByVal height As Integer)
-        Dim Image As New Bitmap(width, height)
+        Dim Image As New Bitmap(width, height), Regions(2, 2) As Rectangle
         Using G = Graphics.FromImage(Image)
             For R As Integer = 0 To 2
                 For C As Integer = 0 To 2
+                    Regions(R, C) = Rectangle.FromLTRB(width * C \ 3, height * R \ 3, width * (C + 1) \ 3, height * (R + 1) \ 3)
                     Using Brush As New SolidBrush(Color.FromArgb(R * 100, C * 100, 50))
-                        G.FillRectangle(Brush, Rectangle.FromLTRB(width * C \ 3, height * R \ 3, width * (C + 1) \ 3, height * (R + 1) \ 3))
+                        G.FillRectangle(Brush, Regions(R, C))
                     End Using
                 Next
             Next
@@ -76,7 +77,7 @@ Public Class ImageButtonTests
         For R As Integer = 0 To 2
             For C As Integer = 0 To 2
                 Dim Piece = Tiles.GetImage(R, C), Expected = Color.FromArgb(R * 100, C * 100, 50).ToArgb()
-                Assert.Equal(New Size(width * (C + 1) \ 3 - width * C \ 3, height * (R + 1) \ 3 - height * R \ 3), Piece.Size)
+                Assert.Equal(Regions(R, C).Size, Piece.Size)
                 Assert.All(Pixels(Piece), Sub(P) Assert.Equal(Expected, P))
             Next
         Next
@@ -92,8 +93,9 @@ Public Class ImageButtonTests
             Environment.CurrentDirectory = Folder
             Using Form As New ImageButtonDemo.Form1()
                 Form.Show()
-                Dim Active = New Bitmap(Demo(Form, "MelteLioImageButtonBase1").ActiveImage)
-                Demo(Form, "MelteLioImageButtonBase1").PerformClick()
+                Dim First = Demo(Form, "MelteLioImageButtonBase1")
+                Dim Active = New Bitmap(First.ActiveImage)
+                First.PerformClick()
 
                 Assert.Equal(9, Directory.GetFiles(Folder).Length)
                 Dim Top = 0
@@ -101,11 +103,8 @@ Public Class ImageButtonTests
                     Dim Left = 0, Height = 0
                     For Column As Integer = 0 To 2
                         Using Piece As New Bitmap(Path.Combine(Folder, "Segment_" & Column & "_" & Row & ".png"))
-                            For Y As Integer = 0 To Piece.Height - 1
-                                For X As Integer = 0 To Piece.Width - 1
-                                    Assert.Equal(Active.GetPixel(Left + X, Top + Y).ToArgb(), Piece.GetPixel(X, Y).ToArgb())
-                                Next
-                            Next
+                            Dim Part = Active.Clone(New Rectangle(Left, Top, Piece.Width, Piece.Height), Active.PixelFormat)
+                            Assert.Equal(Pixels(Part), Pixels(Piece))
                             Left += Piece.Width
                             Height = Piece.Height
                         End Using

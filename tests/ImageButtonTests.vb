@@ -7,7 +7,7 @@ Public Class ImageButtonTests
         Return DirectCast(form.Controls(name), MelteLioImageButtonBase)
     End Function
 
-    ' Issue 2: the form loads the images of all six buttons from the demo's resources.
+    ' The form loads the images of all six buttons from the demo's resources.
     <Fact>
     Public Sub Form1LoadsEachButtonsImagesFromTheResources()
         Using Form As New ImageButtonDemo.Form1()
@@ -23,7 +23,7 @@ Public Class ImageButtonTests
         End Using
     End Sub
 
-    ' Issue 3: the painted face follows the state: normal, hover, pressed, active, and normal where a state has no image.
+    ' The painted face follows the state: normal, hover, pressed, active, and normal where a state has no image.
     <Fact>
     Public Sub TheFaceIsTheImageOfTheState()
         Using Form As New Form(), Other As New System.Windows.Forms.Button(), Subject As New MelteLioImageButtonBase()
@@ -56,7 +56,7 @@ Public Class ImageButtonTests
         End Using
     End Sub
 
-    ' Issue 4: the pieces have the size and the colour of their regions, also where the size does not divide evenly.
+    ' The pieces have the size and the colour of their regions, also where the size does not divide evenly.
     <Theory>
     <InlineData(30, 21)>
     <InlineData(31, 20)>
@@ -83,7 +83,7 @@ Public Class ImageButtonTests
         Next
     End Sub
 
-    ' Issue 4: a click on the first button saves its Active image as nine pieces, Segment_<column>_<row>.png.
+    ' A click on the first button saves its Active image as nine pieces, Segment_<column>_<row>.png.
     <Fact>
     Public Sub ClickingTheFirstButtonSavesTheActiveImageInNinePieces()
         Dim Folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
